@@ -160,7 +160,7 @@ Partial Public Class Form1
         Dim g As Integer
         ' Set old Y-Coord
         Dim old_y_coord As Integer = m_Y
-        For g = 1 To p_number_of_lines
+        For g = 1 To p_number_of_lines - 1
             NewValue(g)
             ' normalize sets bol and m_Y as side effects; PlotValue reads both.
             normalize(CInt(the_value))
@@ -501,6 +501,8 @@ Partial Public Class Form1
         Dim old_y_coord_Original As Integer = m_Y2
         Dim old_y_coord_Diff As Integer = m_Y3
         Dim new_y_coord As Integer
+        ReDim Preserve verikayit(p_number_of_lines + qrs_sample_lenght + 1)
+        ReDim Preserve createsignal(p_number_of_lines + qrs_sample_lenght + 1)
         If whichsource = "mitbih" Then
             For o = CInt(TextBox3.Text) To CInt(TextBox4.Text)
                 new_y_coord = NewValue(o)
