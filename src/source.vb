@@ -152,7 +152,7 @@ Public Class source
         '
         'source
         '
-        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.AutoScaleBaseSize = New System.Drawing.Size(6, 13)
         Me.ClientSize = New System.Drawing.Size(480, 240)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label1, Me.TextBox1, Me.Label2, Me.ComboBox1, Me.Label3, Me.ComboBox2, Me.Label4, Me.TextBox2, Me.Label5, Me.TextBox3, Me.Label6, Me.TextBox4, Me.Label7, Me.TextBox5, Me.Button1})
         Me.Name = "source"
