@@ -1,8 +1,8 @@
 Imports System.Globalization
 
 ''' <summary>
-''' Writes synthetic ECG files: a 1.5 mV R wave and a 0.3 mV S wave every 288 samples (75 bpm at 360 Hz), first at
-''' sample 60, on a flat baseline.
+''' Writes synthetic ECG files: a 1.5 mV R wave and a 0.3 mV S wave every 288 samples (75 bpm at
+''' 360 Hz), first at sample 60, on a flat baseline.
 ''' </summary>
 Module Signals
     Function Sample(ByVal n As Integer) As Double
