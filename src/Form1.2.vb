@@ -29,8 +29,8 @@ Partial Public Class Form1
     Dim total As Double
 
     ''' <summary>
-    ''' Sums of squared values around the R peak, each compared with 50000 to accept a QRS. Only the
-    ''' simulate path clears them every 20 samples.
+    ''' Sums of squared values around the R peak, each compared with 50000 to accept a QRS. Both
+    ''' paths clear them every 20 samples.
     ''' </summary>
     Dim backtotal As Double
     Dim forwardtotal As Double
@@ -487,8 +487,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Processes samples TextBox3 to TextBox4 inclusive. Both branches do the same work per sample,
-    ''' except that only simulate clears backtotal and forwardtotal every 20 samples.
+    ''' Processes samples TextBox3 to TextBox4 inclusive. Both branches do the same work per sample.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim o As Integer
@@ -524,6 +523,8 @@ Partial Public Class Form1
                     ListBox3.Items.Clear()
                     ListBox3.Refresh()
                     kackere = 0
+                    backtotal = 0
+                    forwardtotal = 0
                     total = 0
                 End If
                 writeValue(o, bol, the_value, old_y_coord, m_Y)
@@ -701,6 +702,11 @@ Partial Public Class Form1
             Next
         End If
         If they_are_equal = "yes" Then
+            ' The walks below read up to i_half + 1 samples either side of R, which can lie past the
+            ' window above, so those values are computed here too.
+            For i = rpeak_ind - i_half - 1 To rpeak_ind + i_half + 1
+                verikayit(i) = squareroot(differentiate(i) * 1000)
+            Next
             ' Walks back from R; the_q_pick ends at the lowest index where the value still rises
             ' toward the next sample.
             For nils = rpeak_ind To rpeak_ind - i_half Step -1

@@ -23,20 +23,22 @@ Public Class JobTests
         Assert.Equal(30, p_number_of_lines)
     End Sub
 
-    Private Shared Function Detect(ByVal kind As String) As Form1
-        UseFile(WriteFile(kind = "mitbih", 700), kind)
-        Dim f As New Form1()
-        f.Show()
-        f.TextBox4.Text = "680"
-        f.Button5.PerformClick()
-        Return f
-    End Function
-
+    ''' <summary>
+    ''' The wide R wave, from sample 10, puts the tail of a complex in the next 20-sample window, and
+    ''' puts R at the window's edge so the Q and S walks run past it.
+    ''' </summary>
     <Theory>
-    <InlineData("mitbih")>
-    <InlineData("simulate")>
-    Public Sub QRS_detection_lists_complexes_intervals_rate_and_rhythm(ByVal kind As String)
-        Using f As Form1 = Detect(kind)
+    <InlineData("mitbih", 6, "5", "Q index:63 R peak index:67 S peak index:74 ")>
+    <InlineData("simulate", 6, "5", "Q index:63 R peak index:67 S peak index:74 ")>
+    <InlineData("mitbih", 10, "10", "Q index:63 R peak index:69 S peak index:75 ")>
+    Public Sub QRS_detection_lists_complexes_intervals_rate_and_rhythm(ByVal kind As String, ByVal width As Integer, ByVal first As String, ByVal complex As String)
+        UseFile(WriteFile(kind = "mitbih", 700, width), kind)
+        Using f As New Form1()
+            f.Show()
+            f.TextBox3.Text = first
+            f.TextBox4.Text = "680"
+            f.Button5.PerformClick()
+            Assert.StartsWith(complex, CStr(f.ListBox10.Items(0)))
             Assert.Equal(3, f.ListBox10.Items.Count)
             Assert.Equal(2, f.ListBox4.Items.Count)
             Assert.InRange(CDbl(f.TextBox5.Text), 70, 80)
