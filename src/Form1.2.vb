@@ -284,11 +284,17 @@ Partial Public Class Form1
         End If
 
         Dim w As String = " Sample:" & i & " Sample Value:" & Trim(the_value) & " Round Value:" & bol & " Coordinate x1:" & wid - 2 & " Coordinate y1:" & old_y + 25 & " Coordinate x2:" & wid - 1 & " Coordinate y2:" & new_y + 25
-        gr5.DrawString(w, font7, New SolidBrush(Color.White), 8, 5)
-        gr5.DrawString(txt, font8, New SolidBrush(Color.Red), 9, 20)
-        gr5.DrawString(txt, font8, New SolidBrush(Color.Red), 9, 20)
+        gr5.DrawString(w, font7, Brushes.White, 8, 5)
+        gr5.DrawString(txt, font8, Brushes.Red, 9, 20)
+        gr5.DrawString(txt, font8, Brushes.Red, 9, 20)
+        gr5.Dispose()
+        font7.Dispose()
+        font8.Dispose()
+        font9.Dispose()
 
+        Dim old_image As Image = picvalue.Image
         picvalue.Image = bm5
+        old_image.Dispose()
         picvalue.Update()
     End Sub
 
@@ -305,8 +311,11 @@ Partial Public Class Form1
         ' Graph new chart data
         gr.DrawImage(picGraph.Image, -1, 0)
         gr.DrawLine(Pens.LightGreen, wid - 2, old_y + graphv, wid - 1, new_y + graphv)
-        ' Assign this to the picture box
+        gr.Dispose()
+        ' Assign this to the picture box, then release the image it replaces
+        Dim old_image As Image = picGraph.Image
         picGraph.Image = bm
+        old_image.Dispose()
         ' Force a re-draw of the the picture box
         picGraph.Update()
     End Sub
@@ -325,8 +334,11 @@ Partial Public Class Form1
         gr.DrawImage(original.Image, -1, 0)
         gr.DrawLine(Pens.LightGreen, wido - 2, old_y + yer, wido - 1, new_y + yer)
         gr.DrawLine(Pens.Red, wido - 2, createsignal(i) + 350, wido - 1, createsignal(i) + 350)
-        ' Assign this to the picture box
+        gr.Dispose()
+        ' Assign this to the picture box, then release the image it replaces
+        Dim old_image As Image = original.Image
         original.Image = bm2
+        old_image.Dispose()
         ' Force a re-draw of the the picture box
         original.Update()
     End Sub
@@ -341,8 +353,11 @@ Partial Public Class Form1
         ' Graph new chart data
         gr.DrawImage(Picdiff.Image, -1, 0)
         gr.DrawLine(Pens.LightGreen, wido - 2, old_y + yer, wido - 1, new_y + yer)
-        ' Assign this to the picture box
+        gr.Dispose()
+        ' Assign this to the picture box, then release the image it replaces
+        Dim old_image As Image = Picdiff.Image
         Picdiff.Image = bm3
+        old_image.Dispose()
         ' Force a re-draw of the the picture box
         Picdiff.Update()
     End Sub

@@ -35,9 +35,14 @@ Public Class JobTests
         UseFile(WriteFile(kind = "mitbih", 700, width), kind)
         Using f As New Form1()
             f.Show()
+            Dim plots() As Drawing.Image = {f.picGraph.Image, f.original.Image, f.Picdiff.Image, f.picvalue.Image}
             f.TextBox3.Text = first
             f.TextBox4.Text = "680"
             f.Button5.PerformClick()
+            ' Each plot releases the image it replaces; a released image has no size.
+            For Each replaced As Drawing.Image In plots
+                Assert.Throws(Of ArgumentException)(Function() replaced.Width)
+            Next
             Assert.StartsWith(complex, CStr(f.ListBox10.Items(0)))
             Assert.Equal(3, f.ListBox10.Items.Count)
             Assert.Equal(2, f.ListBox4.Items.Count)
