@@ -522,7 +522,7 @@ Partial Public Class Form1
                 new_y_coord = NewValue(o)
                 ' The derivative is scaled by 1000 and then squared: 0.05 becomes 50, then 2500.
                 the_Sign = differentiate(o) * 1000
-                the_Sign2 = squareroot(the_Sign)
+                the_Sign2 = square(the_Sign)
                 ListBox3.Items.Add(CStr(the_Sign2))
                 ListBox3.Refresh()
                 ' normalize must precede writeValue and PlotValue, which read the bol and m_Y it
@@ -561,7 +561,7 @@ Partial Public Class Form1
             For o = CInt(TextBox3.Text) To CInt(TextBox4.Text)
                 new_y_coord = NewValue(o)
                 the_Sign = differentiate(o) * 1000
-                the_Sign2 = squareroot(the_Sign)
+                the_Sign2 = square(the_Sign)
                 ListBox3.Items.Add(CStr(the_Sign2))
                 ListBox3.Refresh()
                 the_Sign_Normalized = normalize(CInt(the_Sign2))
@@ -619,7 +619,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Squaring drops the sign, so falling and rising slopes count alike.
     ''' </summary>
-    Function squareroot(ByVal value As Double) As Double
+    Function square(ByVal value As Double) As Double
         Dim result As Double
         result = value * value
         Return result
@@ -699,7 +699,7 @@ Partial Public Class Form1
             ' and keeps the first largest value as the R peak.
             For i = check - i_half To check + i_half
                 Dim k As Double
-                k = squareroot(differentiate(i) * 1000)
+                k = square(differentiate(i) * 1000)
                 verikayit(i) = k
                 ListBox6.Items.Add(CStr(k))
                 ListBox6.Refresh()
@@ -720,7 +720,7 @@ Partial Public Class Form1
             ' The walks below read up to i_half + 1 samples either side of R, which can lie past the
             ' window above, so those values are computed here too.
             For i = rpeak_ind - i_half - 1 To rpeak_ind + i_half + 1
-                verikayit(i) = squareroot(differentiate(i) * 1000)
+                verikayit(i) = square(differentiate(i) * 1000)
             Next
             ' Walks back from R; the_q_pick ends at the lowest index where the value still rises
             ' toward the next sample.
