@@ -496,9 +496,9 @@ Partial Public Class Form1
     End Function
 
     Private Sub MenuItem3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
-        Dim desen3 As New source
+        Dim source_form As New source
 
-        desen3.Show()
+        source_form.Show()
     End Sub
 
     ''' <summary>
@@ -655,23 +655,23 @@ Partial Public Class Form1
     ''' values exceeds 3000. average_value is local, so it is 0 on other samples.
     ''' </summary>
     Public Function qrsdet3(ByVal value_after_diffandsquare As Double, ByVal check As Integer) As Array
-        Dim nils, sec_nils As Integer
+        Dim back_index, forward_index As Integer
         Dim the_q_pick, the_s_pick As Integer
-        Dim they_are_equal As String
+        Dim above_threshold As String
         Dim rpeak_val As Double
         Dim rpeak_ind As Integer
         Dim i As Integer
         Dim isqrs As String
         Dim qrsarray As Array
         Dim chtrigger As String
-        Dim chpeakvalue As Integer
+        Dim rtor_interval As Integer
         Dim qrslenght_value As Double
         Dim i_half As Integer
         Dim average_value As Double
         ' CInt rounds half to even: a length of 15 gives 8 on each side, and 13 gives 6.
         i_half = CInt(qrs_sample_lenght / 2)
         chtrigger = "no"
-        they_are_equal = "no"
+        above_threshold = "no"
         rpeak_val = -500
         ListBox2.Items.Add(value_after_diffandsquare)
         ListBox2.Refresh()
@@ -693,7 +693,7 @@ Partial Public Class Form1
         End If
 
         If average_value > 3000 Then
-            they_are_equal = "yes"
+            above_threshold = "yes"
 
             ' Recomputes the squared derivative for each sample within i_half of the current one
             ' and keeps the first largest value as the R peak.
@@ -716,7 +716,7 @@ Partial Public Class Form1
 
             Next
         End If
-        If they_are_equal = "yes" Then
+        If above_threshold = "yes" Then
             ' The walks below read up to i_half + 1 samples either side of R, which can lie past the
             ' window above, so those values are computed here too.
             For i = rpeak_ind - i_half - 1 To rpeak_ind + i_half + 1
@@ -724,19 +724,19 @@ Partial Public Class Form1
             Next
             ' Walks back from R; the_q_pick ends at the lowest index where the value still rises
             ' toward the next sample.
-            For nils = rpeak_ind To rpeak_ind - i_half Step -1
-                If verikayit(nils - 1) < verikayit(nils) Then
-                    the_q_pick = nils
-                    backtotal = backtotal + verikayit(nils)
+            For back_index = rpeak_ind To rpeak_ind - i_half Step -1
+                If verikayit(back_index - 1) < verikayit(back_index) Then
+                    the_q_pick = back_index
+                    backtotal = backtotal + verikayit(back_index)
 
                 End If
             Next
 
             ' Walks forward; the_s_pick ends at the highest index whose next value is lower.
-            For sec_nils = rpeak_ind To rpeak_ind + i_half
-                If verikayit(sec_nils + 1) < verikayit(sec_nils) Then
-                    the_s_pick = sec_nils
-                    forwardtotal = forwardtotal + verikayit(sec_nils)
+            For forward_index = rpeak_ind To rpeak_ind + i_half
+                If verikayit(forward_index + 1) < verikayit(forward_index) Then
+                    the_s_pick = forward_index
+                    forwardtotal = forwardtotal + verikayit(forward_index)
                 End If
             Next
             TextBox12.Text = CStr(backtotal)
@@ -771,8 +771,8 @@ Partial Public Class Form1
             howmanyqrs = CInt(Label4.Text)
             sindex = the_s_pick
             If howmanyqrs > 1 Then
-                chpeakvalue = findrtorinterval(CInt(ListBox9.Items(howmanyqrs - 2)), CInt(ListBox9.Items(howmanyqrs - 1)))
-                TextBox5.Text = CStr(findbpm(chpeakvalue))
+                rtor_interval = findrtorinterval(CInt(ListBox9.Items(howmanyqrs - 2)), CInt(ListBox9.Items(howmanyqrs - 1)))
+                TextBox5.Text = CStr(findbpm(rtor_interval))
                 ' CInt rounds the rate before classifying: 75.4 is checked as 75.
                 isqrs = rhytm_check(CInt(TextBox5.Text))
                 Textbox9.Text = isqrs
