@@ -268,11 +268,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub writeValue(ByVal i As Integer, ByVal bol As Double, ByVal the_value As String, ByVal old_y As Integer, ByVal new_y As Integer)
 
-        Dim bm5 As New Bitmap(700, 50)
+        Dim bm5 As New Bitmap(widw, hgtw)
         Dim txt As String
         Dim font7 As New Font("Verdana", 7)
         Dim font8 As New Font("Verdana", 8)
-        Dim font9 As New Font("Verdana", 9)
         Dim gr5 As Graphics = Graphics.FromImage(bm5)
         gr5.Clear(Color.Red)
         txt = ""
@@ -290,7 +289,6 @@ Partial Public Class Form1
         gr5.Dispose()
         font7.Dispose()
         font8.Dispose()
-        font9.Dispose()
 
         Dim old_image As Image = picvalue.Image
         picvalue.Image = bm5
@@ -456,11 +454,7 @@ Partial Public Class Form1
     ''' is 75 bpm. A zero interval yields positive infinity.
     ''' </summary>
     Public Function findbpm(ByVal rrinterval As Integer) As Double
-        Dim rtor As Double
-        Dim nrtor As Double
-        rtor = rrinterval / p_sampling_frequincy
-        nrtor = 60 / rtor
-        Return nrtor
+        Return 60 / (rrinterval / p_sampling_frequincy)
     End Function
 
     Public Function findrtorinterval(ByVal bas As Integer, ByVal son As Integer) As Integer
@@ -597,7 +591,7 @@ Partial Public Class Form1
         ' against this run's last peak.
         ListBox8.Items.Clear()
         ListBox9.Items.Clear()
-        Label4.Text = CStr(0)
+        Label4.Text = "0"
         howmanyqrs = 0
     End Sub
 
@@ -620,9 +614,7 @@ Partial Public Class Form1
     ''' Squaring drops the sign, so falling and rising slopes count alike.
     ''' </summary>
     Function square(ByVal value As Double) As Double
-        Dim result As Double
-        result = value * value
-        Return result
+        Return value * value
     End Function
 
     ''' <summary>
@@ -634,8 +626,6 @@ Partial Public Class Form1
 
         Dim t As Integer
         Dim ust As Double
-        Dim result As Double
-        Dim strSignal(500000) As String
         Dim real_signal(50000) As Double
         t = 5
 
@@ -646,8 +636,7 @@ Partial Public Class Form1
         real_signal(t - 4) = getrealvalue(whichline - 4)
 
         ust = (((2 * real_signal(t)) + (real_signal(t - 1))) - (real_signal(t - 3)) - (2 * real_signal(t - 4)))
-        result = (0.1 * ust)
-        Return result
+        Return 0.1 * ust
     End Function
 
     ''' <summary>
@@ -661,7 +650,6 @@ Partial Public Class Form1
         Dim rpeak_val As Double
         Dim rpeak_ind As Integer
         Dim i As Integer
-        Dim isqrs As String
         Dim qrsarray As Array
         Dim chtrigger As String
         Dim rtor_interval As Integer
@@ -705,7 +693,7 @@ Partial Public Class Form1
                 ListBox6.Refresh()
                 ListBox7.Items.Add(CStr(i))
                 ListBox7.Refresh()
-                If CDbl(k) > rpeak_val Then
+                If k > rpeak_val Then
                     rpeak_val = k
                     rpeak_ind = i
                 End If
@@ -774,8 +762,7 @@ Partial Public Class Form1
                 rtor_interval = findrtorinterval(CInt(ListBox9.Items(howmanyqrs - 2)), CInt(ListBox9.Items(howmanyqrs - 1)))
                 TextBox5.Text = CStr(findbpm(rtor_interval))
                 ' CInt rounds the rate before classifying: 75.4 is checked as 75.
-                isqrs = rhytm_check(CInt(TextBox5.Text))
-                Textbox9.Text = isqrs
+                Textbox9.Text = rhytm_check(CInt(TextBox5.Text))
                 TextBox5.Refresh()
                 Textbox9.Refresh()
             Else
@@ -807,11 +794,7 @@ Partial Public Class Form1
     End Sub
 
     Public Function qrslenght(ByVal basindex As Integer, ByVal sonindex As Integer) As Double
-        Dim carp_qrs_sn As Integer
-        Dim qrslenght_ms As Double
-        carp_qrs_sn = sonindex - basindex
-        qrslenght_ms = carp_qrs_sn / p_sampling_frequincy
-        Return qrslenght_ms
+        Return (sonindex - basindex) / p_sampling_frequincy
     End Function
 #End Region
 
