@@ -366,9 +366,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub countfile(ByVal path As String)
         Dim i As Integer
-        Dim sfilePath As String = path
         Dim Objreader As IO.StreamReader
-        Objreader = IO.File.OpenText(sfilePath)
+        Objreader = IO.File.OpenText(path)
         Do While Len(Objreader.ReadLine) <> 0
             i = i + 1
         Loop
@@ -385,9 +384,8 @@ Partial Public Class Form1
         Dim i As Integer
         i = 1
         Dim oText, xText As String
-        Dim sfilePath As String = path
         Dim Objreader As IO.StreamReader
-        Objreader = IO.File.OpenText(sfilePath)
+        Objreader = IO.File.OpenText(path)
         For i = 1 To p_number_of_lines - 1
             If i <> whichline Then
                 xText = Objreader.ReadLine()
